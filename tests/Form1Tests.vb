@@ -72,7 +72,7 @@ Public Class Form1Tests
                      Click(f)
                      Assert.Equal("工作时间:" & thrust(0).ToString("0.00") & "s", Find(f, "Label14").Text)
                      Dim rows = Export(f)
-                     Assert.All(rows, Sub(r) Assert.True(Double.Parse(r.Split(","c)(1)) > 100000.0))
+                     Assert.All(rows, Sub(r) Assert.True(r(1) > 100000.0))
                  End Sub)
     End Sub
 
@@ -155,8 +155,8 @@ Public Class Form1Tests
                      Dim result = Run(f)
                      Dim rows = Export(f)
                      Assert.Equal(1001, rows.Length)
-                     Dim times = rows.Select(Function(r) Double.Parse(r.Split(","c)(0))).ToArray()
-                     Dim values = rows.Select(Function(r) Double.Parse(r.Split(","c)(1))).ToArray()
+                     Dim times = rows.Select(Function(r) r(0)).ToArray()
+                     Dim values = rows.Select(Function(r) r(1)).ToArray()
                      Assert.Equal(0.0, times(0))
                      Assert.InRange(times(1000), result(0) - 0.005, result(0) + 0.005)
                      ' Every fifth thrust sample over a fifth of the steps sums to the total impulse.

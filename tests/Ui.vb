@@ -89,8 +89,8 @@ Module Ui
         Return text
     End Function
 
-    ''' <summary>Exports the curve into a new file through the save dialog and returns its rows.</summary>
-    Function Export(ByVal f As Form) As String()
+    ''' <summary>Exports the curve into a new file through the save dialog and returns its rows of time and value.</summary>
+    Function Export(ByVal f As Form) As Double()()
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".csv")
         Answer(Sub() MenuItem(f, "输出当前图象数据CSV格式ToolStripMenuItem").PerformClick(),
                Sub(d)
@@ -102,7 +102,7 @@ Module Ui
                    Next
                End Sub)
         If Not IO.File.Exists(path) Then Return Nothing
-        Dim rows = IO.File.ReadAllLines(path)
+        Dim rows = IO.File.ReadAllLines(path).Select(Function(r) r.Split(","c).Select(AddressOf Double.Parse).ToArray()).ToArray()
         IO.File.Delete(path)
         Return rows
     End Function
