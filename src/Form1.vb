@@ -9,7 +9,12 @@ Public Class Form1
         Dim ref2 As Drawing.Point
         Timer1.Enabled = False
         If TextBox2.Text <> "" And TextBox3.Text <> "" And TextBox4.Text <> "" And TextBox5.Text <> "" And TextBox6.Text <> "" And TextBox23.Text <> "" And TextBox24.Text <> "" Then
-            If IsNumeric(TextBox2.Text) And IsNumeric(TextBox3.Text) And IsNumeric(TextBox4.Text) And IsNumeric(TextBox5.Text) And IsNumeric(TextBox6.Text) And IsNumeric(TextBox23.Text) And IsNumeric(TextBox24.Text) Then
+            ' The custom propellant also needs its density, its characteristic velocity and the a and n
+            ' of each band that a bound other than 999 lets the pressure reach.
+            If IsNumeric(TextBox2.Text) And IsNumeric(TextBox3.Text) And IsNumeric(TextBox4.Text) And IsNumeric(TextBox5.Text) And IsNumeric(TextBox6.Text) And IsNumeric(TextBox23.Text) And IsNumeric(TextBox24.Text) And (RadioButton6.Checked = False Or
+                    (IsNumeric(TextBox22.Text) And IsNumeric(TextBox9.Text) And IsNumeric(TextBox7.Text) And IsNumeric(TextBox8.Text) And
+                    (TextBox10.Text = "999" Or IsNumeric(TextBox11.Text) And IsNumeric(TextBox12.Text)) And (TextBox13.Text = "999" Or IsNumeric(TextBox14.Text) And IsNumeric(TextBox15.Text)) And
+                    (TextBox16.Text = "999" Or IsNumeric(TextBox17.Text) And IsNumeric(TextBox18.Text)) And (TextBox19.Text = "999" Or IsNumeric(TextBox20.Text) And IsNumeric(TextBox21.Text)))) Then
                 ' Erosion may be zero or negative. Segments must be a positive whole number and
                 ' the expansion ratio at least 1. Comparing the Text values with numbers relies on
                 ' late-bound conversion, which the IsNumeric check allows.
@@ -165,7 +170,7 @@ Public Class Form1
                     g.DrawString("s", Me.Font, s1, PictureBox1.Width - 27, PictureBox1.Height - 30)
                     Dim a1 As New Drawing.Point
                     Dim a12 As New Drawing.Point
-                    Dim a2 As Object = 0
+                    Dim a2 As Object = 50
                     ' A segment is drawn every 50 samples, from m to m+50; stopping at tm-50 keeps
                     ' m+50 within dp. x runs from 45 across Width-100 pixels, and y rises from the
                     ' baseline at Height-40 over Height-100 pixels.
@@ -224,7 +229,10 @@ Public Class Form1
                         ref2.X = ref2.X + ((PictureBox1.Width - 100) / 8)
                     Next
 
+                    g.Dispose() : p1.Dispose() : p3.Dispose() : s1.Dispose()
+                    Dim old As Image = PictureBox1.Image
                     PictureBox1.Image = Pic
+                    If old IsNot Nothing Then old.Dispose()
                 Else
                     MsgBox("发动机参数有误！")
                 End If

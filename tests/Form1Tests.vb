@@ -91,6 +91,13 @@ Public Class Form1Tests
                      ' KNSU's chamber pressure passes 1 MPa, where the second band's faster law takes over.
                      SetText(f, "TextBox10", "1", "TextBox11", "12", "TextBox12", "0.3")
                      Assert.True(Run(f)(0) < knsu(0))
+                     ' An empty density, or an empty a of the band that the bound of 1 MPa opens, is refused.
+                     For Each box In {"TextBox22", "TextBox11"}
+                         Dim good = Find(f, box).Text
+                         SetText(f, box, "")
+                         Assert.Equal("发动机参数有误！", Message(Sub() CType(Find(f, "Button1"), Button).PerformClick()))
+                         SetText(f, box, good)
+                     Next
                  End Sub)
     End Sub
 
