@@ -168,29 +168,29 @@ Public Class Form1
                         g.DrawString("Mpa", Me.Font, s1, 18, 30)
                     End If
                     g.DrawString("s", Me.Font, s1, PictureBox1.Width - 27, PictureBox1.Height - 30)
-                    Dim a1 As New Drawing.Point
-                    Dim a12 As New Drawing.Point
-                    Dim a2 As Object = 50
+                    Dim segStart As New Drawing.Point
+                    Dim segEnd As New Drawing.Point
+                    Dim sinceDrawn As Object = 50
                     ' A segment is drawn every 50 samples, from m to m+50; stopping at tm-50 keeps
                     ' m+50 within dp. x runs from 45 across Width-100 pixels, and y rises from the
                     ' baseline at Height-40 over Height-100 pixels.
                     For m = 0 To tm - 50
-                        If a2 = 50 Then
-                            a2 = 0
-                            a1.X = 45 + ((PictureBox1.Width - 100) * m) / tm
-                            a12.X = 45 + ((PictureBox1.Width - 100) * (m + 50)) / tm
+                        If sinceDrawn = 50 Then
+                            sinceDrawn = 0
+                            segStart.X = 45 + ((PictureBox1.Width - 100) * m) / tm
+                            segEnd.X = 45 + ((PictureBox1.Width - 100) * (m + 50)) / tm
                             If RadioButton1.Checked = True Then
-                                a1.Y = (dp(m) / Pt) * (PictureBox1.Height - 100)
-                                a12.Y = (dp(m + 50) / Pt) * (PictureBox1.Height - 100)
+                                segStart.Y = (dp(m) / Pt) * (PictureBox1.Height - 100)
+                                segEnd.Y = (dp(m + 50) / Pt) * (PictureBox1.Height - 100)
                             ElseIf RadioButton2.Checked = True Then
-                                a1.Y = ((dp(m) / 1000000.0) / Pt) * (PictureBox1.Height - 100)
-                                a12.Y = ((dp(m + 50) / 1000000.0) / Pt) * (PictureBox1.Height - 100)
+                                segStart.Y = ((dp(m) / 1000000.0) / Pt) * (PictureBox1.Height - 100)
+                                segEnd.Y = ((dp(m + 50) / 1000000.0) / Pt) * (PictureBox1.Height - 100)
                             End If
-                            g.DrawLine(p3, a1.X - 5, PictureBox1.Height - 40 - a1.Y, a12.X - 5, PictureBox1.Height - 40 - a12.Y)
+                            g.DrawLine(p3, segStart.X - 5, PictureBox1.Height - 40 - segStart.Y, segEnd.X - 5, PictureBox1.Height - 40 - segEnd.Y)
                         End If
-                        a2 += 1
+                        sinceDrawn += 1
                     Next
-                    g.DrawLine(p3, a12.X - 5, PictureBox1.Height - 40 - a12.Y, PictureBox1.Width - 50, PictureBox1.Height - 40)
+                    g.DrawLine(p3, segEnd.X - 5, PictureBox1.Height - 40 - segEnd.Y, PictureBox1.Width - 50, PictureBox1.Height - 40)
                     ' Seven value labels run from 0 to Pt in sixths, with fewer decimals for
                     ' larger peaks.
                     If Pt > 100 Then
@@ -492,19 +492,19 @@ Public Class Form1
 
 #Region "数据输出模块"
     Private Sub 输出当前图象数据CSV格式ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 输出当前图象数据CSV格式ToolStripMenuItem.Click
-        Dim fun
+        Dim csv
         SaveFileDialog1.Filter = "(*.csv)|*.csv"
         ' Form1_Load sets P to 0 and every validated run sets it to 100 kPa or more, so P <> 0
         ' means dp holds data.
         If P <> 0 Then
             If SaveFileDialog1.ShowDialog() = DialogResult.OK AndAlso SaveFileDialog1.FileName <> "" Then
-                fun = ""
+                csv = ""
                 For I1 As Integer = 0 To 5000 Step 5
                     ' Every fifth sample gives 1001 rows: time in s, then force in N or pressure
                     ' in Pa.
-                    fun = fun + Format((I1 / 5000) * t, "0.00000") + "," + Format(dp(I1), "0.000") + vbNewLine
+                    csv = csv + Format((I1 / 5000) * t, "0.00000") + "," + Format(dp(I1), "0.000") + vbNewLine
                 Next
-                My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, fun, False)
+                My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, csv, False)
             End If
         Else
             MsgBox("还没有绘制图象......")
