@@ -95,7 +95,7 @@ Public Class Form1Tests
                      For Each box In {"TextBox22", "TextBox11"}
                          Dim good = Find(f, box).Text
                          SetText(f, box, "")
-                         Assert.Equal("发动机参数有误！", Message(Sub() CType(Find(f, "Button1"), Button).PerformClick()))
+                         Assert.Equal("发动机参数有误！", Calculate(f))
                          SetText(f, box, good)
                      Next
                  End Sub)
@@ -136,7 +136,7 @@ Public Class Form1Tests
                      For Each bad In {({"TextBox2", ""}), ({"TextBox23", "2.5"}), ({"TextBox24", "0.5"})}
                          Dim good = Find(f, bad(0)).Text
                          SetText(f, bad)
-                         Assert.Equal("发动机参数有误！", Message(Sub() CType(Find(f, "Button1"), Button).PerformClick()))
+                         Assert.Equal("发动机参数有误！", Calculate(f))
                          Assert.Equal(last, label.Text)
                          SetText(f, bad(0), good)
                      Next

@@ -43,9 +43,14 @@ Module Ui
         CType(Find(f, name), Object).Checked = value
     End Sub
 
+    ''' <summary>Clicks 计算内弹道 and returns the message that it shows, or Nothing.</summary>
+    Function Calculate(ByVal f As Form) As String
+        Return Message(Sub() CType(Find(f, "Button1"), Button).PerformClick())
+    End Function
+
     ''' <summary>Clicks 计算内弹道, failing if it shows a message.</summary>
     Sub Click(ByVal f As Form)
-        Assert.Null(Message(Sub() CType(Find(f, "Button1"), Button).PerformClick()))
+        Assert.Null(Calculate(f))
     End Sub
 
     ''' <summary>Clicks 计算内弹道 and returns the numbers in Label14: burn time, total and specific impulse.</summary>
